@@ -230,7 +230,7 @@ Start:
 
             'convert to uppercase
             Cel = Cel.ToUpper
-            DataGridView1.Rows(F).Cells(0).Value = Cel
+            If DataGridView1.Rows(F).Cells(0).Value <> Cel Then DataGridView1.Rows(F).Cells(0).Value = Cel
         Next
 
         Label4.Text = DataGridView1.Rows.Count
