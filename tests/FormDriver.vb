@@ -20,6 +20,11 @@ Module FormDriver
         Return form
     End Function
 
+    Sub ShowTab(ByVal form As Form, ByVal page As String)
+        Ctl(form, "TabControl1").SelectedTab = Ctl(form, page)
+        Application.DoEvents()
+    End Sub
+
     Function Ctl(ByVal form As Form, ByVal name As String) As Object
         Return form.Controls.Find(name, True)(0)
     End Function

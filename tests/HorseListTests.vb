@@ -1,10 +1,5 @@
 Public Class HorseListTests
 
-    Private Shared Sub ShowHorseList(ByVal form As Form1)
-        Ctl(form, "TabControl1").SelectedTab = Ctl(form, "TabPage3")
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function Add(ByVal form As Form1, ByVal name As String) As String
         Ctl(form, "TextBox3").Text = name
         Return Answer(Sub() Ctl(form, "Button1").PerformClick())
@@ -30,7 +25,7 @@ Public Class HorseListTests
     <Fact>
     Sub Add_StoresTheNameUppercaseSortedAndSaved()
         Using form = Start("SEA BISCUIT", "ARKLE")
-            ShowHorseList(form)
+            ShowTab(form, "TabPage3")
             Assert.Null(Add(form, "Red Rum"))
             Dim grid As DataGridView = Ctl(form, "DataGridView1")
             Assert.Equal({"ARKLE", "RED RUM", "SEA BISCUIT"}, Names(grid))
@@ -44,7 +39,7 @@ Public Class HorseListTests
     <Fact>
     Sub Add_RefusesAnEmptyBoxADuplicateALeadingSpaceAndAnInvalidCharacter()
         Using form = Start("ARKLE")
-            ShowHorseList(form)
+            ShowTab(form, "TabPage3")
             Assert.Null(Add(form, ""))
             Assert.Equal("Horse already listed.", Add(form, "Arkle"))
             Assert.Equal("You can not start with a SPACE(s)", Add(form, " Shergar"))
@@ -57,7 +52,7 @@ Public Class HorseListTests
     <Fact>
     Sub EditAndDelete_StoreUppercaseDropRowsAndSaveOnLeavingTheGrid()
         Using form = Start("ARKLE", "RED RUM", "SEA BISCUIT", "SHERGAR")
-            ShowHorseList(form)
+            ShowTab(form, "TabPage3")
             Dim grid As DataGridView = Ctl(form, "DataGridView1")
             grid.Focus()
             Edit(grid, 0, "desert orchid")

@@ -4,8 +4,7 @@ Public Class RunnersTests
 
     Private Shared Function Runners(ByVal text As String) As Form1
         Dim form = Start("ARKLE", "RED RUM", "SEA BISCUIT")
-        Ctl(form, "TabControl1").SelectedTab = Ctl(form, "TabPage4")
-        Application.DoEvents()
+        ShowTab(form, "TabPage4")
         Ctl(form, "TextBox1").Text = text
         Return form
     End Function
@@ -60,11 +59,9 @@ Public Class RunnersTests
             Assert.Empty(Names(Ctl(form, "DataGridView2")))
             Ctl(form, "TextBox1").Text = Racecard
             Search(form)
-            Ctl(form, "TabControl1").SelectedTab = Ctl(form, "TabPage3")
-            Application.DoEvents()
+            ShowTab(form, "TabPage3")
             Assert.Empty(Names(Ctl(form, "DataGridView2")))
-            Ctl(form, "TabControl1").SelectedTab = Ctl(form, "TabPage4")
-            Application.DoEvents()
+            ShowTab(form, "TabPage4")
             Search(form)
             Assert.Equal({"ARKLE", "RED RUM"}, Names(Ctl(form, "DataGridView2")))
         End Using
