@@ -323,8 +323,9 @@ Start:
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         PrevCnt = 0
-        ' Discards the Next/Previous history and leaves 501 empty slots.
+        ' Discards the Next/Previous history and leaves 501 empty slots, so Previous waits for Find.
         ReDim Prev(500)
+        Button8.Enabled = False
         TextBox1.Select(0, 0)
 
         'If already executed then exit

@@ -47,6 +47,10 @@ Public Class RunnersTests
             Assert.False(Ctl(form, "Button6").Enabled)
             Ctl(form, "Button8").PerformClick()
             Assert.Equal({first, 7}, {text.SelectionStart, text.SelectionLength})
+            text.Text = Racecard & ", 3 Arkle"
+            Search(form)
+            Ctl(form, "Button8").PerformClick()
+            Assert.False(Ctl(form, "Button8").Enabled)
         End Using
     End Sub
 
