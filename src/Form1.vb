@@ -465,13 +465,14 @@ Start:
 
         Try
 
+            System.IO.Directory.CreateDirectory(".\Backups\")
             If System.IO.File.Exists(InputFile) = True Then
                 ' File.Copy without the overwrite flag throws if the target exists, so the old
                 ' backup for this day is deleted first.
                 System.IO.File.Delete(OutputFile)
                 System.IO.File.Copy(InputFile, OutputFile)
             Else
-                System.IO.File.Create(OutputFile)
+                System.IO.File.Create(OutputFile).Close()
                 System.IO.File.Copy(InputFile, OutputFile)
             End If
 

@@ -6,12 +6,19 @@
 Module FormDriver
 
     ''' <summary>
-    ''' A fresh working folder with the Backups folder that the build makes beside the exe, and a
-    ''' HorseList.dat of the names given, if any.
+    ''' Mono meets an exception in an event handler by closing the program, which asks to confirm;
+    ''' this hands it to the test instead.
+    ''' </summary>
+    Sub New()
+        AddHandler Application.ThreadException, Sub(sender, e) Throw e.Exception
+    End Sub
+
+    ''' <summary>
+    ''' A fresh working folder with a HorseList.dat of the names given, if any.
     ''' </summary>
     Function Start(ParamArray names() As String) As Form1
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(Path.Combine(folder, "Backups"))
+        Directory.CreateDirectory(folder)
         If names.Length > 0 Then File.WriteAllLines(Path.Combine(folder, "HorseList.dat"), names)
         Environment.CurrentDirectory = folder
         Dim form As New Form1
