@@ -270,9 +270,9 @@ Start:
 
         FileOpen(1, "HorseList.dat", OpenMode.Input)
         Do Until EOF(1)
-            Input(1, Horse(Count))
-            ' A blank line reads as Nothing and is stored as a single space, so the row still gets
-            ' a value.
+            Horse(Count) = LineInput(1)
+            ' A blank line reads as an empty string and is stored as a single space, so the row
+            ' still gets a value.
             If Horse(Count) = Nothing Then
                 Horse(Count) = " "
 
