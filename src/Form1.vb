@@ -151,7 +151,7 @@ Public Class Form1
         'converts horse name to ascii and checks each character is in the printable range. If not warning will be shown.
         Dim Txt As Char
         For K = 1 To Len(TextBox3.Text)
-            Txt = CChar((Mid(TextBox3.Text, K, 1)))
+            Txt = CChar(Mid(TextBox3.Text, K, 1))
 
             ' Only characters 32 to 125 are accepted. A tab (9) or '~' (126) is rejected.
             If Asc(Txt) < 32 Or (Asc(Txt) > 125) Then
@@ -315,7 +315,7 @@ Start:
     End Sub
 
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
-        Label4.text = DataGridView1.Rows.Count
+        Label4.Text = DataGridView1.Rows.Count
         Button4.Enabled = True
 
     End Sub
