@@ -265,7 +265,7 @@ Start:
 
         ' Opening in Append mode creates HorseList.dat if it is absent, so the Input open below
         ' does not fail on the first run.
-        FileOpen(4, "HorseList.dat", OpenMode.Append)
+        FileOpen(IOFileNum, "HorseList.dat", OpenMode.Append)
         FileClose(IOFileNum)
 
         FileOpen(1, "HorseList.dat", OpenMode.Input)
@@ -307,7 +307,7 @@ Start:
 
         ' Writes one name per line in grid order, which is sorted ascending.
         For F = 0 To DataGridView1.Rows.Count - 1
-            PrintLine(2, DataGridView1.Rows(F).Cells(0).Value)
+            PrintLine(IOFileNum, DataGridView1.Rows(F).Cells(0).Value)
         Next
 
         FileClose(IOFileNum)
