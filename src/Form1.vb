@@ -457,10 +457,10 @@ Start:
         Dim OutputFile As String
 
         InputFile = "HorseList.dat"
-        ' Str gives a positive number a leading space, and the Mid keeps the full length. Day 7
+        ' Str gives a positive number a leading space. Day 7
         ' gives " 7", so the backup is named " 7HorseList.dat". Only 31 names occur, and each
         ' overwrites the file from the same day of an earlier month.
-        Print = Mid(Str(Dayofmth), 1, Len(Str(Dayofmth)))
+        Print = Str(Dayofmth)
         OutputFile = ".\Backups\" & Print & "HorseList.dat"
 
         Try
